@@ -7,11 +7,55 @@ Public Class Form1Tests
         Dim f = StartForm1()
         Assert.Equal("Pocket PC Simulated Browser", f.Text)
         Assert.Equal("saved.example/home", f.txtHomePage.Text)
-        Assert.Equal("saved.example/home", f.ComboBox1.Text)
+        Assert.Equal("http://saved.example/home", f.ComboBox1.Text)
 
         Dim given = StartForm1("""given.example/page""")
-        Assert.Equal("given.example/page", given.ComboBox1.Text)
+        Assert.Equal("http://given.example/page", given.ComboBox1.Text)
         Assert.Equal("saved.example/home", given.txtHomePage.Text)
+    End Sub
+
+    <Fact>
+    Public Sub GoLoadsTheAddressAndListsItOnce()
+        Dim f = StartForm1()
+        For i = 1 To 2
+            f.ComboBox1.Text = "127.0.0.1:8765/a.html"
+            f.btnGo.PerformClick()
+            Assert.Equal("http://127.0.0.1:8765/a.html", f.ComboBox1.Text)
+        Next
+        Assert.Equal(1, f.ComboBox1.Items.Cast(Of String)().Count(Function(item) item = "127.0.0.1:8765/a.html"))
+
+        f.ComboBox1.Text = "https://secure.example/"
+        f.btnGo.PerformClick()
+        Assert.Equal("https://secure.example/", f.WebBrowser1.Url.ToString())
+
+        f.ComboBox1.Text = ""
+        Assert.Contains("Invalid URI", Answering(Sub() f.btnGo.PerformClick()))
+        Assert.Equal("https://secure.example/", f.WebBrowser1.Url.ToString())
+    End Sub
+
+    <Fact>
+    Public Sub BackRefreshHomeAndFavoritesLoadPages()
+        Dim f = StartForm1()
+        Dim loads As New List(Of String)
+        AddHandler f.WebBrowser1.DocumentCompleted, Sub(sender, e) loads.Add(e.Url.ToString())
+        f.ComboBox1.Text = "first.example/"
+        Answering(Sub() ClickLink(f.LinkLabelAddFavorite), "First")
+        f.btnGo.PerformClick()
+        f.ComboBox1.Text = "second.example/"
+        f.btnGo.PerformClick()
+
+        Click(f.picBack)
+        Assert.Equal("http://first.example/", f.ComboBox1.Text)
+        Click(f.picRefresh)
+        Assert.Equal({"http://first.example/", "http://first.example/"}, loads.Skip(2))
+
+        f.txtHomePage.Text = "home.example/"
+        Click(f.picHome)
+        Assert.Equal("http://home.example/", f.ComboBox1.Text)
+        Click(f.picFavorite)
+        ClickLink(f.LinkLabelF1)
+        Assert.Equal("http://first.example/", f.ComboBox1.Text)
+        Assert.False(f.PanelFavorite.Visible)
     End Sub
 
     <Fact>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the forms as a user does: shown forms, clicks raised through the controls' own events,
 ''' and answers for the modal message and input boxes. Settings go to a folder of the test run.
