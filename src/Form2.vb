@@ -178,7 +178,7 @@ Public Class Form2
                 lastUrl = strUrl
                 stack.Push(strUrl)
             End If
-            If strUrl.ToUpper.StartsWith("HTTP://") = False Then
+            If strUrl.ToUpper.StartsWith("HTTP://") = False AndAlso strUrl.ToUpper.StartsWith("HTTPS://") = False Then
                 strUrl = "http://" & strUrl
             End If
             WebBrowser1.Url = New Uri(strUrl)

@@ -10,7 +10,7 @@ Module Module1
             strHomeUrl = words(0)
         End If
 
-        Application.Run(New Form1)
+        Application.Run(My.Forms.Form1)
     End Sub
 
 End Module

@@ -9,6 +9,7 @@ Public Class Form1Tests
         Assert.Equal("saved.example/home", f.txtHomePage.Text)
         Assert.Equal("http://saved.example/home", f.ComboBox1.Text)
 
+        Quit(f)
         Dim given = StartForm1("""given.example/page""")
         Assert.Equal("http://given.example/page", given.ComboBox1.Text)
         Assert.Equal("saved.example/home", given.txtHomePage.Text)

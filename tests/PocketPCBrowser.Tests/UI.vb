@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Drives the forms as a user does: shown forms, clicks raised through the controls' own events,
 ''' and answers for the modal message and input boxes. Settings go to a folder of the test run.
@@ -19,11 +21,17 @@ Public MustInherit Class UI
     ''' <summary>Starts the main window as Module1.Main does.</summary>
     Protected Shared Function StartForm1(Optional ByVal homeUrl As String = "") As Form1
         Global.PocketPCBrowser.Module1.strHomeUrl = homeUrl
-        Dim f As New Form1
+        Dim f = Global.PocketPCBrowser.My.MyProject.Forms.Form1
         f.Show()
         Application.DoEvents()
         Return f
     End Function
+
+    ''' <summary>Quit, then Close on the thank-you panel.</summary>
+    Protected Shared Sub Quit(ByVal f As Form1)
+        f.QuitToolStripMenuItem.PerformClick()
+        f.btnClose.PerformClick()
+    End Sub
 
     Protected Shared Sub Click(ByVal c As Control)
         Raise(c, "OnClick", EventArgs.Empty)
@@ -65,7 +73,7 @@ Public MustInherit Class UI
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            If TypeOf f Is Form1 Then DirectCast(f, Form1).btnClose.PerformClick() Else f.Close()
+            If TypeOf f Is Form1 Then Quit(DirectCast(f, Form1)) Else f.Close()
             f.Dispose()
         Next
         Application.DoEvents()
