@@ -116,7 +116,7 @@ Public Class Form1
                 strUrl = "http://" & strUrl
             End If
 
-            WebBrowser1.Url = New System.Uri((strUrl))
+            WebBrowser1.Url = New System.Uri(strUrl)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
